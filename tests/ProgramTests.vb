@@ -1,6 +1,6 @@
 Imports Xunit
 
-Public Class JobTests
+Public Class ProgramTests
 
     <Fact>
     Public Sub HelpWindowShowsNotesInOrderWithIconFromResources()
